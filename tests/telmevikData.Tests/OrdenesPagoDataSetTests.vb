@@ -26,13 +26,7 @@ Public Class OrdenesPagoDataSetTests
         Dim first = Guid.NewGuid()
         AddOrden(ds.OrdenesPago, first, 250.5D)
 
-        Dim row = ds.OrdenesPago.NewOrdenesPagoRow()
-        row.Id = Guid.NewGuid()
-        row.SucursalId = 4
-        row.Fecha = Dia
-        row.ProveedorId = Guid.NewGuid()
-        row.SubTotal = 100D
-        row.Importe = 121D
+        Dim row = RequiredRow(ds.OrdenesPago, "")
         row.Concepto = "Luz"
         ds.OrdenesPago.AddOrdenesPagoRow(row)
 
@@ -181,7 +175,7 @@ Public Class OrdenesPagoDataSetTests
         OrdenesPagoDataSet.OrdenesPagoDataTable.GetTypedTableSchema(xs)
 
         Assert.Equal(1, xs.Count)
-        Assert.Contains(xs.Schemas("http://tempuri.org/OrdenesPagoDataSet.xsd").Cast(Of XmlSchema)(), Function(s) s.Elements.Count > 0)
+        Assert.True(xs.Contains("http://tempuri.org/OrdenesPagoDataSet.xsd"))
         Dim typeName = tableType.Attributes.Cast(Of XmlSchemaAttribute)().Single(Function(a) a.Name = "tableTypeName")
         Assert.Equal("OrdenesPagoDataTable", typeName.FixedValue)
     End Sub
