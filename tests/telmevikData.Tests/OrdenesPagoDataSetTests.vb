@@ -21,7 +21,7 @@ Public Class OrdenesPagoDataSetTests
     End Function
 
     <Fact>
-    Public Sub J1_RecordsOrdersAndReadsThemBack()
+    Public Sub RecordsOrdersAndReadsThemBack()
         Dim ds As New OrdenesPagoDataSet()
         Dim first = Guid.NewGuid()
         AddOrden(ds.OrdenesPago, first, 250.5D)
@@ -49,7 +49,7 @@ Public Class OrdenesPagoDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J2_FindsAndRemovesAnOrderById()
+    Public Sub FindsAndRemovesAnOrderById()
         Dim ds As New OrdenesPagoDataSet()
         Dim id = Guid.NewGuid()
         Dim row = AddOrden(ds.OrdenesPago, id, 10D)
@@ -70,7 +70,7 @@ Public Class OrdenesPagoDataSetTests
     <InlineData("ProveedorId")>
     <InlineData("SubTotal")>
     <InlineData("Importe")>
-    Public Sub J3_RefusesAnOrderThatLacksARequiredValue(column As String)
+    Public Sub RefusesAnOrderThatLacksARequiredValue(column As String)
         Dim ds As New OrdenesPagoDataSet()
         AddOrden(ds.OrdenesPago, Guid.NewGuid(), 10D)
         ds.OrdenesPago.AddOrdenesPagoRow(RequiredRow(ds.OrdenesPago, ""))
@@ -81,7 +81,7 @@ Public Class OrdenesPagoDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J3_RefusesARepeatedId()
+    Public Sub RefusesARepeatedId()
         Dim ds As New OrdenesPagoDataSet()
         Dim id = Guid.NewGuid()
         AddOrden(ds.OrdenesPago, id, 10D)
@@ -92,7 +92,7 @@ Public Class OrdenesPagoDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J4_OptionalValuesCanBeNull()
+    Public Sub OptionalValuesCanBeNull()
         Dim ds As New OrdenesPagoDataSet()
         Dim row = AddOrden(ds.OrdenesPago, Guid.NewGuid(), 10D)
         Assert.False(row.IsFechaAnulacionNull())
@@ -110,7 +110,7 @@ Public Class OrdenesPagoDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J5_RaisesTypedRowEvents()
+    Public Sub RaisesTypedRowEvents()
         Dim ds As New OrdenesPagoDataSet()
         Dim table = ds.OrdenesPago
         Dim seen As New List(Of (Name As String, Args As OrdenesPagoDataSet.OrdenesPagoRowChangeEvent))
@@ -129,7 +129,7 @@ Public Class OrdenesPagoDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J6_WriteXmlThenReadXmlGivesTypedRows()
+    Public Sub WriteXmlThenReadXmlGivesTypedRows()
         Dim ds As New OrdenesPagoDataSet()
         Dim id = Guid.NewGuid()
         AddOrden(ds.OrdenesPago, id, 99.99D).SetConceptoNull()
@@ -154,7 +154,7 @@ Public Class OrdenesPagoDataSetTests
     <Theory>
     <InlineData(SchemaSerializationMode.IncludeSchema)>
     <InlineData(SchemaSerializationMode.ExcludeSchema)>
-    Public Sub J6_XmlSerializerRoundTripGivesTypedRows(mode As SchemaSerializationMode)
+    Public Sub XmlSerializerRoundTripGivesTypedRows(mode As SchemaSerializationMode)
         Dim ds As New OrdenesPagoDataSet()
         ds.SchemaSerializationMode = mode
         Dim id = Guid.NewGuid()
@@ -167,7 +167,7 @@ Public Class OrdenesPagoDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J6_TypedSchemasAreAddedOnce()
+    Public Sub TypedSchemasAreAddedOnce()
         Dim xs As New XmlSchemaSet()
         OrdenesPagoDataSet.GetTypedDataSetSchema(xs)
         OrdenesPagoDataSet.GetTypedDataSetSchema(xs)
@@ -184,7 +184,7 @@ Public Class OrdenesPagoDataSetTests
     <InlineData(SchemaSerializationMode.IncludeSchema, SerializationFormat.Xml)>
     <InlineData(SchemaSerializationMode.ExcludeSchema, SerializationFormat.Xml)>
     <InlineData(SchemaSerializationMode.IncludeSchema, SerializationFormat.Binary)>
-    Public Sub J7_BinaryFormatterRoundTripGivesTypedDataSet(mode As SchemaSerializationMode, format As SerializationFormat)
+    Public Sub BinaryFormatterRoundTripGivesTypedDataSet(mode As SchemaSerializationMode, format As SerializationFormat)
         Dim ds As New OrdenesPagoDataSet()
         ds.SchemaSerializationMode = mode
         ds.RemotingFormat = format
@@ -201,7 +201,7 @@ Public Class OrdenesPagoDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J8_CloneAndCopyStayTyped()
+    Public Sub CloneAndCopyStayTyped()
         Dim ds As New OrdenesPagoDataSet()
         ds.SchemaSerializationMode = SchemaSerializationMode.ExcludeSchema
         Dim id = Guid.NewGuid()
